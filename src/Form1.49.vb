@@ -1,6 +1,6 @@
 Imports System.Security
 Imports mshtml
-Partial Public Class Form1
+Partial Friend Class Form1
     ''' <summary>
     ''' Looks up the follow-on list for the character in FAST. Keys are tested one by one with exact
     ''' string equality, and the first match assigns FASTary, calls Xx0 and leaves at once. X22

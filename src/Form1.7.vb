@@ -11,8 +11,6 @@ Partial Friend Class Form1
 
 #Region "   +++++++++++++++++Api+++++++++++++++++++++++++++++"
 
-    Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByRef lParam As Integer) As Integer
-    Const WM_SETHOTKEY As Integer = &H32
 
 #End Region
 

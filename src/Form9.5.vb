@@ -1,4 +1,4 @@
-Partial Public Class Form9
+Partial Friend Class Form9
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

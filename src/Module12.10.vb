@@ -1,10 +1,4 @@
-Module Module12
-    ''' <summary>
-    ''' These are declared without a type, so each is Object. TOP_ChCodeX and TOP_ChCodeX2 are
-    ''' always set together from Ch3_n and Ch3_Coden with the same n. TOP_ChCodeX_1 and
-    ''' TOP_ChCodeX_2 are set the same way from Ch4_n and Ch4_Coden.
-    ''' </summary>
-    Public TOP_ChCodeX, TOP_ChCodeX2, TOP_ChCodeX_1, TOP_ChCodeX_2
+Partial Module Module12
     ''' <summary>
     ''' Only the empty string and the listed symbols are handled. Any other First_Code matches no
     ''' branch, so all four fields keep the values from the previous call.

@@ -1,4 +1,4 @@
-Module Module12
+Partial Module Module12
 
     Public TOP_ListCount1 As Long 'ListCount1 變數
 
@@ -20,10 +20,8 @@ Module Module12
 
     Public FindCh_Two_Record_v54_2_No4 As String
 
-    Public TOP_FindCh_Char, TOP_ChX, TOP_ChX2 As Object, TOP_FindCh_Char2010 As Object
 
-    Public TOP_ChCodeX, TOP_ChCodeX2, TOP_ChCodeX_1, TOP_ChCodeX_2 As Object
-    Public TOP_ChCodeX5_1, TOP_ChCodeX5_2 As Object
+
 
 
     ''' <summary>

@@ -2,7 +2,7 @@
 ''' This module holds one step of the numbered English word-list loaders. Its only job is to fill
 ''' two blocks and then pass control to the next step.
 ''' </summary>
-Module Module15
+Partial Module Module15
     ''' <summary>
     ''' Takes no arguments and returns nothing. Its effects are the two array assignments and the
     ''' chained call. Calling it alone is never a partial load, because it always goes on to run

@@ -1,4 +1,4 @@
-Module Module15
+Partial Module Module15
     ''' <summary>
     ''' Fills the first two thousand-word blocks of the English word list, then chains to
     ''' SetEngData_2 so one call here starts filling the whole list. Every slot from 0 to 999 in

@@ -2,7 +2,7 @@
 ''' Holds one loader in a chain of numbered loaders for the phrase list. The data is written as
 ''' code, so changing a phrase means editing this source and rebuilding.
 ''' </summary>
-Module Module16
+Partial Module Module16
 	''' <summary>
 	''' Fills ChnData_29 and then ChnData_30 with 1,000 phrases each, then hands on to
 	''' SetChnData_16. The two block numbers here are 2×15−1 = 29 and 2×15 = 30. Nothing is read

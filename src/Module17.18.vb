@@ -1,4 +1,4 @@
-Module Module17
+Partial Module Module17
     ''' <summary>
     ''' Fills four blocks of 500 kanji–kana pairs, 2000 entries in all, and hands each block to its
     ''' own variable. It then calls SetJpnAData_19 as its last statement. That call is made from

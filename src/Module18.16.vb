@@ -3,7 +3,7 @@
 ''' Sub. It is one link in a chain of loaders. It fills tables 35, 35_2, 36 and 36_2, then hands off
 ''' to SetJpnBData_19, so one call fills these four tables and everything the later loaders fill.
 ''' </summary>
-Module Module18
+Partial Module Module18
     ''' <summary>
     ''' Builds four tables of 500 glosses each, 2,000 strings in total, in a fixed order: size a
     ''' table, set slots 0 to 499 by explicit index, move to the next table, and call the next

@@ -3,7 +3,7 @@
 ''' namespace. Every field here is initialized the first time any member of the module is touched,
 ''' not per form or per call.
 ''' </summary>
-Module Module18
+Partial Module Module18
     ''' <summary>
     ''' With no As clause these fields are typed Object, so all use is late-bound and the file
     ''' compiles only under Option Strict Off. Each starts as a bare New Object() that holds no

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Module members are shared, so each field below has a single copy for the whole program.
 ''' </summary>
-Module Module3
+Partial Module Module3
     ''' <summary>
     ''' With no As clause each field is typed Object. Each starts as its own distinct instance, so
     ''' no two compare equal with Is until one is reassigned.

@@ -1,0 +1,77 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the tests' window work on one thread, the way the program runs all its forms on one, and
+''' starts Form1 once through the program's own default instance (My.Forms), as the program does.
+''' </summary>
+Public Module Ui
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private Worker As Thread
+
+    ''' <summary>Runs body on the window thread and rethrows what it throws.</summary>
+    Public Sub Run(body As Action)
+        SyncLock Work
+            If Worker Is Nothing Then
+                Worker = New Thread(Sub()
+                                        Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
+                                        For Each a In Work.GetConsumingEnumerable()
+                                            a()
+                                        Next
+                                    End Sub)
+                Worker.SetApartmentState(ApartmentState.STA)
+                Worker.IsBackground = True
+                Worker.Start()
+            End If
+        End SyncLock
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim()
+            Work.Add(Sub()
+                         Try
+                             body()
+                             Application.DoEvents()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+    End Sub
+
+    ''' <summary>The program's Form1, shown once so that its Load has run. Call it inside Run.</summary>
+    Public Function Main() As evtenor.Form1
+        Dim f = evtenor.My.MyProject.Forms.Form1
+        If Not f.IsHandleCreated OrElse Not Loaded Then
+            Loaded = True
+            f.Show()
+            Application.DoEvents()
+        End If
+        Return f
+    End Function
+    Private Loaded As Boolean
+
+    ''' <summary>Raises a key down and key up on a form, as the window system does for a typed key.</summary>
+    Public Sub Press(form As Control, key As Keys)
+        Dim args As New KeyEventArgs(key)
+        Raise(form, "OnKeyDown", args)
+        Raise(form, "OnKeyUp", New KeyEventArgs(key))
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Calls a protected On... raiser of a control, so its handlers run as for a real event.</summary>
+    Public Sub Raise(target As Control, raiser As String, args As EventArgs)
+        Dim m = GetType(Control).GetMethod(raiser, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Type() {args.GetType()}, Nothing)
+        If m Is Nothing Then m = target.GetType().GetMethod(raiser, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        Try
+            m.Invoke(target, New Object() {args})
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Sub
+End Module
