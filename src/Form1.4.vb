@@ -3,7 +3,7 @@ Option Explicit On
 Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class Form1
 	Inherits System.Windows.Forms.Form
-	Private Sub Form1_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs)
+	Private Sub Form1_KeyUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
 		Dim KeyCode As Short = eventArgs.KeyCode
 		' KeyData keeps the modifier flags above the low 16 bits, so this division gives 1 for
 		' Shift, 2 for Control and 4 for Alt, summed when combined. For example Ctrl+A is &H20041,

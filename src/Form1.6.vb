@@ -1,7 +1,7 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs)
+    Private Sub Form1_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Dim eventKeyCode As Short = eventArgs.KeyCode
         ' KeyData keeps the modifier flags above the 16-bit key code (Shift &H10000, Control
         ' &H20000, Alt &H40000). Integer division by &H10000 therefore leaves only the modifiers:

@@ -203,7 +203,7 @@ Partial Class Form1
     End Sub
 
 
-    Private Sub Form1_MouseWheel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form1_MouseWheel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseWheel
         '鼠標滾輪 :120 -120
 
         Select Case e.Delta
@@ -239,12 +239,12 @@ Partial Class Form1
         Dim Data_Input_Array(1) As Byte
         Unicode_str1 = ""
         For i = 1 To Len(Unicode_Text) Step 1
-            ' Above 4095, Hex returns four digits, so the first two form the high byte.
+            ' Above 255, Hex is padded to four digits, so the first two form the high byte.
             ' Encoding.Unicode is little-endian, so the high byte goes in index 1. For example,
             ' U+4E2D gives "4E2D" and the bytes {&H2D, &H4E}, which decode back to the same
             ' character.
-            If AscW(Mid(Unicode_Text, i, 1)) > 4095 Then '中文字
-                Data_Input = Hex(AscW(Mid(Unicode_Text, i, 1)))
+            If AscW(Mid(Unicode_Text, i, 1)) > 255 Then '中文字
+                Data_Input = Hex(AscW(Mid(Unicode_Text, i, 1))).PadLeft(4, "0"c)
                 Data_Input_Array(1) = CInt("&H" + Mid(Data_Input, 1, 2))
                 Data_Input_Array(0) = CInt("&H" + Mid(Data_Input, 3, 2))
                 Unicode_str1 = Unicode_str1 + System.Text.Encoding.Unicode.GetString(Data_Input_Array)

@@ -50,7 +50,7 @@ Partial Friend Class Form9
     Dim ARRAYnum As Integer
     Dim ListCount1 As Integer, ListCount2 As Integer, ListCount3 As Integer
     Dim Counter1 As Integer '計數器
-    Dim ByteAry() As Byte
+    Dim ByteAry(1) As Byte
     Dim str1 As String
     Dim Cmp_Uni_JIS_Counter As Short
 

@@ -16,6 +16,7 @@ Partial Module Module1
     ''' keystrokes and pastes land in that window rather than in this form.
     ''' </summary>
     Public Declare Function SetForegroundWindow Lib "user32" (ByVal hWnd As Integer) As Integer
+    Public Declare Function GetForegroundWindow Lib "user32" () As Integer
 
 
     Public Declare Function EnumChildWindows Lib "user32" (ByVal hWndParent As Integer, ByVal lpEnumFunc As Integer, ByVal lParam As Integer) As Integer

@@ -8,7 +8,7 @@ Imports System.Threading
 ''' Runs the tests' window work on one thread, the way the program runs all its forms on one, and
 ''' starts Form1 once through the program's own default instance (My.Forms), as the program does.
 ''' </summary>
-Public Module Ui
+Friend Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private Worker As Thread
 
@@ -44,11 +44,15 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 
-    ''' <summary>The program's Form1, shown once so that its Load has run. Call it inside Run.</summary>
+    ''' <summary>
+    ''' The program's Form1, shown once so that its Load has run, with its word files in a new empty
+    ''' folder so every run starts as a first start. Call it inside Run.
+    ''' </summary>
     Public Function Main() As evtenor.Form1
         Dim f = evtenor.My.MyProject.Forms.Form1
         If Not f.IsHandleCreated OrElse Not Loaded Then
             Loaded = True
+            AppDomain.CurrentDomain.SetData("DataDirectory", IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName)
             f.Show()
             Application.DoEvents()
         End If

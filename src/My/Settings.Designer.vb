@@ -45,7 +45,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\選擇詞句記錄檔.mdb"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/選擇詞句記錄檔.sqlite"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
         Public ReadOnly Property 選擇詞句記錄檔ConnectionString() As String
             Get
@@ -55,7 +55,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\狂龍自訂詞庫.mdb"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/狂龍自訂詞庫.sqlite"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
         Public ReadOnly Property 狂龍自訂詞庫ConnectionString() As String
             Get

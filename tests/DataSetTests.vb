@@ -1,0 +1,79 @@
+''' <summary>
+''' The two typed DataSets as Form1's jobs use them: a word added to the user's list (狂龍自訂詞庫)
+''' with K or Alt+Enter, and a phrase picked in Text3 recorded in 選擇詞句記錄檔. Each is looked up
+''' again through a new DataSet and adapter, so it is read back from the SQLite file.
+''' </summary>
+Public Class DataSetTests
+
+    <Fact>
+    Public Sub KPressedTwiceStoresTheComposedTwoCharacterWord()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   Compose(f, Keys.NumPad1, Keys.NumPad3)
+                   Assert.Equal("八巴", f.Text1.Text)
+                   Ui.Press(f, Keys.K)
+                   Assert.Equal("再按一次 K 鍵", f.List1.Items(6))
+                   Ui.Press(f, Keys.K)
+                   Assert.Equal("已經記錄到", f.List1.Items(3))
+                   Dim ds As New evtenor.狂龍自訂詞庫DataSet
+                   Call New evtenor.狂龍自訂詞庫DataSetTableAdapters.二字詞TableAdapter().Fill(ds.二字詞)
+                   Assert.Single(ds.二字詞.Select("Word = '八巴' AND Code = 'ㄅㄚㄅㄚ'"))
+                   Assert.True(f.ListBox1.Items.Contains("八巴"))
+                   f.Text1.Text = ""
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AltEnterTwiceStoresAThreeCharacterWordInTheThreeFourTable()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   Compose(f, Keys.NumPad3, Keys.NumPad1, Keys.NumPad3)
+                   Ui.Press(f, Keys.Enter Or Keys.Alt)
+                   Ui.Press(f, Keys.Enter Or Keys.Alt)
+                   Dim ds As New evtenor.狂龍自訂詞庫DataSet
+                   Call New evtenor.狂龍自訂詞庫DataSetTableAdapters.三四字詞TableAdapter().Fill(ds.三四字詞)
+                   Call New evtenor.狂龍自訂詞庫DataSetTableAdapters.二字詞TableAdapter().Fill(ds.二字詞)
+                   Assert.Single(ds.三四字詞.Select("Word = '巴八巴' AND Code = 'ㄅㄅㄅ'"))
+                   Assert.Empty(ds.二字詞.Select("Word = '巴八巴'"))
+                   f.Text1.Text = ""
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub APhrasePickedInText3IsRecordedWithItsCode()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   Ui.Press(f, Keys.Escape)
+                   f.Text1.Text = ""
+                   If evtenor.Module2.START_Code = 0 Then Ui.Raise(f.Label20, "OnClick", EventArgs.Empty)
+                   ' The code and the candidates stand for what the two-character code lookup shows.
+                   f.Label11.Text = "ㄚㄚ"
+                   f.List1.Items.Clear()
+                   f.List1.Items.Add("爸爸")
+                   Ui.Press(f, Keys.F1)
+                   Ui.Press(f.Text3, Keys.NumPad1)
+                   Try
+                       Assert.Equal("爸爸", f.Text1.Text)
+                       Dim ds As New evtenor.選擇詞句記錄檔DataSet
+                       Call New evtenor.選擇詞句記錄檔DataSetTableAdapters.二字詞TableAdapter().Fill(ds.二字詞)
+                       Assert.Single(ds.二字詞.Select("Word = '爸爸' AND Code = 'ㄚㄚ'"))
+                       Assert.True(f.List3.Items.Contains("爸爸"))
+                   Finally
+                       Ui.Raise(f.Label20, "OnClick", EventArgs.Empty)
+                       f.Text1.Text = ""
+                   End Try
+               End Sub)
+    End Sub
+
+    ''' <summary>Types ㄅㄚ (NumPad7 twice), Enter for the first tone, then picks with each key.</summary>
+    Private Shared Sub Compose(f As evtenor.Form1, ParamArray picks As Keys())
+        Ui.Press(f, Keys.Escape)
+        f.Text1.Text = ""
+        For Each pick In picks
+            Ui.Press(f, Keys.NumPad7)
+            Ui.Press(f, Keys.NumPad7)
+            Ui.Press(f, Keys.Enter)
+            Ui.Press(f, pick)
+        Next
+    End Sub
+End Class

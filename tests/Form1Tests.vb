@@ -1,0 +1,92 @@
+Imports System.Drawing
+
+''' <summary>
+''' Form1 as the program starts it: the controls its designer part creates, the resources it and
+''' the other forms load, and the key and wheel events joined to its handlers.
+''' </summary>
+Public Class Form1Tests
+
+    <Fact>
+    Public Sub LoadRunsToItsEndWithTheControlsInPlace()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   ' Setting List1's colour is Load's last step before its closing flag.
+                   Assert.Equal(Color.Black, f.List1.ForeColor)
+                   Assert.Same(f, f.Label10_0.Parent)
+                   Assert.True(f.Timer1.Enabled)
+                   Assert.NotNull(f.NotifyIcon1.Icon)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KeypadKeysComposeASyllableAndEnterShowsItsCandidates()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   Ui.Press(f, Keys.Escape)
+                   Ui.Press(f, Keys.NumPad7)
+                   Ui.Press(f, Keys.NumPad7)
+                   Assert.Equal("ㄅ", f.Label10_0.Text)
+                   Assert.Equal("ㄚ", f.Label10_1.Text)
+                   Ui.Press(f, Keys.Enter)
+                   Assert.StartsWith("八捌巴", f.Label2.Text)
+                   Ui.Press(f, Keys.Escape)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WheelScrollsTheCandidateListByEightRows()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   f.List1.Items.Clear()
+                   For i = 1 To 30
+                       f.List1.Items.Add(i.ToString())
+                   Next
+                   f.List1.TopIndex = 0
+                   Ui.Raise(f, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 0, 0, -120))
+                   Assert.Equal(8, f.List1.TopIndex)
+                   f.List1.Items.Clear()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BoundBoxesCarryEachTablesWordAndCodeIntoTheHiddenLists()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   f.選擇詞句記錄檔DataSet.二字詞.Rows.Add(f.選擇詞句記錄檔DataSet.二字詞.Count + 1, "甲乙", "ㄐㄧ")
+                   f.選擇詞句記錄檔DataSet._三_四字詞.Rows.Add(f.選擇詞句記錄檔DataSet._三_四字詞.Count + 1, "甲乙丙", "ㄐㄧㄅ")
+                   f.狂龍自訂詞庫DataSet.二字詞.Rows.Add(f.狂龍自訂詞庫DataSet.二字詞.Count + 1, "丁戊", "ㄉㄨ")
+                   f.狂龍自訂詞庫DataSet.三四字詞.Rows.Add(f.狂龍自訂詞庫DataSet.三四字詞.Count + 1, "丁戊己", "ㄉㄨㄐ")
+                   f.狂龍自訂詞庫DataSet.五至九字詞.Rows.Add(f.狂龍自訂詞庫DataSet.五至九字詞.Count + 1, "庚辛壬癸子", "ㄍㄒㄖㄍㄗ")
+                   f.SetList2()
+                   f.SetList5_4ch()
+                   f.SetListBox1()
+                   f.SetListBox3()
+                   f.SetListBox5()
+                   Try
+                       ' The row just added is the last one each copy loop reads.
+                       Assert.Equal({"甲乙", "ㄐㄧ"}, {Last(f.List3), Last(f.List2)})
+                       Assert.Equal({"甲乙丙", "ㄐㄧㄅ"}, {Last(f.List4), Last(f.List5)})
+                       Assert.Equal({"丁戊", "ㄉㄨ"}, {Last(f.ListBox1), Last(f.ListBox2)})
+                       Assert.Equal({"丁戊己", "ㄉㄨㄐ"}, {Last(f.ListBox3), Last(f.ListBox4)})
+                       Assert.Equal({"庚辛壬癸子", "ㄍㄒㄖㄍㄗ"}, {Last(f.ListBox5), Last(f.ListBox6)})
+                   Finally
+                       f.選擇詞句記錄檔DataSet.RejectChanges()
+                       f.狂龍自訂詞庫DataSet.RejectChanges()
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheOtherFormsFindTheirResources()
+        Ui.Run(Sub()
+                   For Each t In {GetType(evtenor.Form2), GetType(evtenor.Form4), GetType(evtenor.Form7),
+                                  GetType(evtenor.Form8), GetType(evtenor.Form10), GetType(evtenor.Form11)}
+                       CType(Activator.CreateInstance(t, True), Form).Dispose()
+                   Next
+               End Sub)
+    End Sub
+
+    Private Shared Function Last(list As ListBox) As String
+        Return CStr(list.Items(list.Items.Count - 1))
+    End Function
+End Class
