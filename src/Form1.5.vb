@@ -96,7 +96,7 @@ Partial Friend Class Form1
 		End If
 	End Sub
 	
-	Private Sub NotifyIcon2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon1.Click
+	Private Sub NotifyIcon2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon2.Click
 		If Form_Load_OK = 1 Then
 			Me.Visible = True
 			Me.BringToFront()

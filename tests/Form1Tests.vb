@@ -89,4 +89,27 @@ Public Class Form1Tests
     Private Shared Function Last(list As ListBox) As String
         Return CStr(list.Items(list.Items.Count - 1))
     End Function
+    <Fact>
+    Public Sub AltXHidesToTheTrayAndEachTrayIconBringsTheWindowBack()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   ' The first activation ends the start; the tray icons answer only after it.
+                   Ui.Raise(f, "OnActivated", EventArgs.Empty)
+                   Ui.Press(f, Keys.X Or Keys.Alt)
+                   Assert.False(f.Visible)
+                   Assert.True(f.NotifyIcon1.Visible)
+                   ClickIcon(f.NotifyIcon1)
+                   Assert.True(f.Visible)
+                   Assert.True(f.NotifyIcon2.Visible)
+                   ' Tab parks the window left of the screen; NotifyIcon2 centres it again.
+                   f.Left = -500
+                   ClickIcon(f.NotifyIcon2)
+                   Assert.True(f.Left > 0)
+               End Sub)
+    End Sub
+
+    Private Shared Sub ClickIcon(icon As NotifyIcon)
+        GetType(NotifyIcon).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(icon, New Object() {EventArgs.Empty})
+    End Sub
+
 End Class
