@@ -77,18 +77,26 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub TheOtherFormsFindTheirResources()
+    Public Sub PageDownOpensTheTwoCharacterWordsOfTheLastCharacter()
         Ui.Run(Sub()
-                   For Each t In {GetType(evtenor.Form2), GetType(evtenor.Form4), GetType(evtenor.Form7),
-                                  GetType(evtenor.Form8), GetType(evtenor.Form10), GetType(evtenor.Form11)}
-                       CType(Activator.CreateInstance(t, True), Form).Dispose()
-                   Next
+                   Dim f = Ui.Main()
+                   Ui.Press(f, Keys.Escape)
+                   f.Text1.Text = "木"
+                   Ui.Press(f, Keys.PageDown)
+                   Dim w = evtenor.My.MyProject.Forms.Form8
+                   ' No window manager runs under xvfb to activate the new window.
+                   Ui.Raise(w, "OnActivated", EventArgs.Empty)
+                   Dim words = w.List1.Items.Cast(Of Object)().Select(Function(x) x.ToString()).ToList()
+                   w.Hide()
+                   f.Text1.Text = ""
+                   Assert.Contains(words, Function(x) x.Contains("木瓜"))
                End Sub)
     End Sub
 
     Private Shared Function Last(list As ListBox) As String
         Return CStr(list.Items(list.Items.Count - 1))
     End Function
+
     <Fact>
     Public Sub AltXHidesToTheTrayAndEachTrayIconBringsTheWindowBack()
         Ui.Run(Sub()
