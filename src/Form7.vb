@@ -80,6 +80,7 @@ Friend Class Form7
         Text1.ReadOnly = False
         Text1.SelectionStart = Len(Text1.Text)
         If FASTch3codecmp = 2 Then
+            First_Code = Mid(FASTch3code, 1, 1)
             FindCh3Code()
             List2_Scroll()
             FASTch3code = ""
@@ -88,6 +89,7 @@ Friend Class Form7
             Exit Sub
         End If
         If FASTch4codecmp = 3 Then
+            First_Code = Mid(FASTch4code, 1, 1)
             FindCh4Code()
             List2_Scroll()
             FASTch4code = ""

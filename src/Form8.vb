@@ -54,6 +54,7 @@ Partial Friend Class Form8
 			FASTch2code = ""
 			FAST = ""
 		ElseIf FASTch2codeAcmp = 1 Then 
+			First_Code = Mid(FASTch2codeA, 1, 1)
 			FindChCodeA()
 			List1_Scroll()
 			FASTch2codeA = ""

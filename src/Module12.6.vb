@@ -130,7 +130,7 @@ Partial Module Module12
     Public Sub KLDB_Text1_Len_cmp_v58()
         If Len(Form1.Text1.Text) = 1 Then
             KLDB_Code_01 = Form1.KEYXA_bak
-            KLDB_Code_cmp = Mid(KLDB_Code_01, Len(KLDB_Code_01), 1)
+            KLDB_Code_cmp = Right(KLDB_Code_01, 1)
             ' For lengths 1 and 2 only one trailing tone mark is removed; a code ending in "ˇ"
             ' loses just that last character.
             If KLDB_Code_cmp = "˙" Or KLDB_Code_cmp = "ˊ" Or KLDB_Code_cmp = "ˇ" Or KLDB_Code_cmp = "ˋ" Then
@@ -139,7 +139,7 @@ Partial Module Module12
             End If
         ElseIf Len(Form1.Text1.Text) = 2 Then
             KLDB_Code_02 = Form1.KEYXA_bak
-            KLDB_Code_cmp = Mid(KLDB_Code_02, Len(KLDB_Code_02), 1)
+            KLDB_Code_cmp = Right(KLDB_Code_02, 1)
             If KLDB_Code_cmp = "˙" Or KLDB_Code_cmp = "ˊ" Or KLDB_Code_cmp = "ˇ" Or KLDB_Code_cmp = "ˋ" Then
                 KLDB_Code_02 = Mid(KLDB_Code_02, 1, Len(KLDB_Code_02) - 1)
                 Exit Sub

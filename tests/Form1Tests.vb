@@ -120,4 +120,46 @@ Public Class Form1Tests
         GetType(NotifyIcon).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(icon, New Object() {EventArgs.Empty})
     End Sub
 
+    <Fact>
+    Public Sub TheFirstZPickBeforeAnySyllableAddsItsMark()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   Ui.Press(f, Keys.Escape)
+                   f.Text1.Text = ""
+                   ' No syllable has been composed yet at a fresh start.
+                   Dim bak = f.KEYXA_bak
+                   f.KEYXA_bak = Nothing
+                   Try
+                       Ui.Press(f, Keys.Z)
+                       Ui.Press(f, Keys.NumPad3)
+                       Assert.Equal("。", f.Text1.Text)
+                   Finally
+                       f.KEYXA_bak = bak
+                       f.Text1.Text = ""
+                       Ui.Press(f, Keys.Escape)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TLooksUpItsOwnCodeWhenText1AlreadyHoldsText()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   Ui.Press(f, Keys.Escape)
+                   f.Text1.Text = "電視機"
+                   ' ㄉ T ㄕ T ㄐ T; ㄐ is keypad 6's second symbol, taken with Space.
+                   For Each k In {Keys.NumPad9, Keys.T, Keys.NumPad3, Keys.T, Keys.NumPad6, Keys.Space, Keys.T}
+                       Ui.Press(f, k)
+                   Next
+                   Dim w = evtenor.My.MyProject.Forms.Form7
+                   ' Under Mono the lookup's Activated comes after the keys; no window manager raises it here.
+                   Ui.Raise(w, "OnActivated", EventArgs.Empty)
+                   Dim words = w.List2.Items.Cast(Of Object)().Select(Function(x) x.ToString()).ToList()
+                   w.Hide()
+                   f.Text1.Text = ""
+                   Ui.Press(f, Keys.Escape)
+                   Assert.Contains("電視機", words)
+               End Sub)
+    End Sub
+
 End Class
