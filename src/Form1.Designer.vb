@@ -161,12 +161,14 @@ Partial Friend Class Form1
         '
         'Label11
         '
+        Me.Label11.Font = New System.Drawing.Font("新細明體", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Label11.Location = New System.Drawing.Point(113, 31)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(80, 16)
         '
         'Label9
         '
+        Me.Label9.Font = New System.Drawing.Font("新細明體", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.Label9.Location = New System.Drawing.Point(196, 31)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(35, 16)
@@ -288,45 +290,59 @@ Partial Friend Class Form1
         '
         'CmdLabel6
         '
+        Me.CmdLabel6.Font = New System.Drawing.Font("新細明體", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.CmdLabel6.Location = New System.Drawing.Point(184, 48)
         Me.CmdLabel6.Name = "CmdLabel6"
         Me.CmdLabel6.Size = New System.Drawing.Size(41, 19)
+        Me.CmdLabel6.Text = "清除"
         '
         'CmdLabel7
         '
+        Me.CmdLabel7.Font = New System.Drawing.Font("新細明體", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.CmdLabel7.Location = New System.Drawing.Point(184, 64)
         Me.CmdLabel7.Name = "CmdLabel7"
         Me.CmdLabel7.Size = New System.Drawing.Size(46, 19)
+        Me.CmdLabel7.Text = "隱藏"
         '
         'CmdLabel8
         '
+        Me.CmdLabel8.Font = New System.Drawing.Font("新細明體", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.CmdLabel8.Location = New System.Drawing.Point(184, 82)
         Me.CmdLabel8.Name = "CmdLabel8"
         Me.CmdLabel8.Size = New System.Drawing.Size(46, 19)
+        Me.CmdLabel8.Text = "複製"
         '
         'CmdLabel9
         '
+        Me.CmdLabel9.Font = New System.Drawing.Font("新細明體", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.CmdLabel9.Location = New System.Drawing.Point(184, 99)
         Me.CmdLabel9.Name = "CmdLabel9"
         Me.CmdLabel9.Size = New System.Drawing.Size(46, 19)
+        Me.CmdLabel9.Text = "換色"
         '
         'CmdLabel1
         '
+        Me.CmdLabel1.Font = New System.Drawing.Font("新細明體", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.CmdLabel1.Location = New System.Drawing.Point(184, 116)
         Me.CmdLabel1.Name = "CmdLabel1"
         Me.CmdLabel1.Size = New System.Drawing.Size(46, 19)
+        Me.CmdLabel1.Text = "結束"
         '
         'CmdLabel2
         '
+        Me.CmdLabel2.Font = New System.Drawing.Font("新細明體", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.CmdLabel2.Location = New System.Drawing.Point(224, 50)
         Me.CmdLabel2.Name = "CmdLabel2"
         Me.CmdLabel2.Size = New System.Drawing.Size(15, 19)
+        Me.CmdLabel2.Text = "版"
         '
         'CmdLabel10
         '
+        Me.CmdLabel10.Font = New System.Drawing.Font("新細明體", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
         Me.CmdLabel10.Location = New System.Drawing.Point(231, 69)
         Me.CmdLabel10.Name = "CmdLabel10"
         Me.CmdLabel10.Size = New System.Drawing.Size(14, 19)
+        Me.CmdLabel10.Text = "窗"
         '
         'Picture1
         '
@@ -416,8 +432,11 @@ Partial Friend Class Form1
         '
         'Text4
         '
-        Me.Text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.二字詞BindingSource, "Word", True))
+        Me.Text4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.二字詞BindingSource, "Word", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Text4.Name = "Text4"
+        ' Mono binds a box only once it has a window, and a box hidden before the form shows gets
+        ' none: Text4 and Text6 are made before hiding, so a word set in them reaches its row.
+        Me.Text4.CreateControl()
         Me.Text4.Visible = False
         '
         'Text5
@@ -428,8 +447,9 @@ Partial Friend Class Form1
         '
         'Text6
         '
-        Me.Text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.三_四字詞BindingSource, "Word", True))
+        Me.Text6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.三_四字詞BindingSource, "Word", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Text6.Name = "Text6"
+        Me.Text6.CreateControl()
         Me.Text6.Visible = False
         '
         'Text7

@@ -76,4 +76,37 @@ Public Class DataSetTests
             Ui.Press(f, pick)
         Next
     End Sub
+
+    <Fact>
+    Public Sub APhrasePickedAgainForARecordedCodeReplacesItsWord()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   Dim record = evtenor.Module2.DataBase_Record
+                   Ui.Press(f, Keys.Escape)
+                   f.Text1.Text = ""
+                   If evtenor.Module2.START_Code = 0 Then Ui.Raise(f.Label20, "OnClick", EventArgs.Empty)
+                   ' ㄇㄚㄇㄚ lists 媽媽 罵罵 嬤嬤 and keypad 3 records 嬤嬤; ㄇㄛㄇㄛ and keypad 1 record a
+                   ' second row; then ㄇㄚㄇㄚ puts 嬤嬤 back, and F1 with keypad 1 picks 媽媽 in its place.
+                   Dim ma = {Keys.NumPad8, Keys.NumPad7, Keys.NumPad8, Keys.NumPad7}
+                   Dim mo = {Keys.NumPad8, Keys.NumPad8, Keys.NumPad8, Keys.NumPad8}
+                   Dim codes = {ma, mo, ma}
+                   Dim picks = {Keys.NumPad3, Keys.NumPad1, Keys.NumPad1}
+                   Try
+                       For i = 0 To 2
+                           For Each key In codes(i)
+                               Ui.Press(f, key)
+                           Next
+                           If i = 2 Then Ui.Press(f, Keys.F1)
+                           Ui.Press(f.Text3, picks(i))
+                       Next
+                       Dim ds As New evtenor.選擇詞句記錄檔DataSet
+                       Call New evtenor.選擇詞句記錄檔DataSetTableAdapters.二字詞TableAdapter().Fill(ds.二字詞)
+                       Assert.Equal("媽媽", ds.二字詞.Select("Code = 'ㄇㄚㄇㄚ'").Single()("Word"))
+                   Finally
+                       Ui.Raise(f.Label20, "OnClick", EventArgs.Empty)
+                       evtenor.Module2.DataBase_Record = record
+                       f.Text1.Text = ""
+                   End Try
+               End Sub)
+    End Sub
 End Class
