@@ -72,6 +72,11 @@ Public MustInherit Class WordTableAdapter
     End Function
 
     Public Overridable Function Update(ByVal dataTable As WordDataTable) As Integer
+        ' Mono's BindingSource leaves the edit of its last row open when MoveNext cannot move on
+        ' (.NET ends it on every move): end it here, so a word bound into that row is written too.
+        For Each row As Global.System.Data.DataRow In dataTable.Rows
+            row.EndEdit()
+        Next
         Return Me.Adapter.Update(dataTable)
     End Function
 

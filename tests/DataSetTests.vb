@@ -40,30 +40,45 @@ Public Class DataSetTests
     End Sub
 
     <Fact>
-    Public Sub APhrasePickedInText3IsRecordedWithItsCode()
+    Public Sub APhrasePickedInText3IsRecordedAndAPickForTheSameCodeReplacesIt()
         Ui.Run(Sub()
                    Dim f = Ui.Main()
+                   Dim record = evtenor.Module2.DataBase_Record
                    Ui.Press(f, Keys.Escape)
                    f.Text1.Text = ""
                    If evtenor.Module2.START_Code = 0 Then Ui.Raise(f.Label20, "OnClick", EventArgs.Empty)
-                   ' The code and the candidates stand for what the two-character code lookup shows.
-                   f.Label11.Text = "ㄚㄚ"
-                   f.List1.Items.Clear()
-                   f.List1.Items.Add("爸爸")
-                   Ui.Press(f, Keys.F1)
-                   Ui.Press(f.Text3, Keys.NumPad1)
                    Try
-                       Assert.Equal("爸爸", f.Text1.Text)
-                       Dim ds As New evtenor.選擇詞句記錄檔DataSet
-                       Call New evtenor.選擇詞句記錄檔DataSetTableAdapters.二字詞TableAdapter().Fill(ds.二字詞)
-                       Assert.Single(ds.二字詞.Select("Word = '爸爸' AND Code = 'ㄚㄚ'"))
-                       Assert.True(f.List3.Items.Contains("爸爸"))
+                       ' ㄇㄚㄇㄚ lists 媽媽 罵罵 嬤嬤 and keypad 3 records 嬤嬤, the table's first and only row.
+                       CodeMaMa(f)
+                       Ui.Press(f.Text3, Keys.NumPad3)
+                       Assert.Equal("嬤嬤", f.Text1.Text)
+                       Assert.Equal("嬤嬤", RecordedWord("ㄇㄚㄇㄚ"))
+                       Assert.True(f.List3.Items.Contains("嬤嬤"))
+                       ' The same code puts 嬤嬤 back, and F1 with keypad 1 picks 媽媽 in its place.
+                       CodeMaMa(f)
+                       Ui.Press(f, Keys.F1)
+                       Ui.Press(f.Text3, Keys.NumPad1)
+                       Assert.Equal("媽媽", RecordedWord("ㄇㄚㄇㄚ"))
                    Finally
                        Ui.Raise(f.Label20, "OnClick", EventArgs.Empty)
+                       evtenor.Module2.DataBase_Record = record
                        f.Text1.Text = ""
                    End Try
                End Sub)
     End Sub
+
+    Private Shared Sub CodeMaMa(f As evtenor.Form1)
+        For Each key In {Keys.NumPad8, Keys.NumPad7, Keys.NumPad8, Keys.NumPad7}
+            Ui.Press(f, key)
+        Next
+    End Sub
+
+    ''' <summary>The word recorded for a code in the two-character table, read back from the file.</summary>
+    Private Shared Function RecordedWord(code As String) As Object
+        Dim ds As New evtenor.選擇詞句記錄檔DataSet
+        Call New evtenor.選擇詞句記錄檔DataSetTableAdapters.二字詞TableAdapter().Fill(ds.二字詞)
+        Return ds.二字詞.Select("Code = '" & code & "'").Single()("Word")
+    End Function
 
     ''' <summary>Types ㄅㄚ (NumPad7 twice), Enter for the first tone, then picks with each key.</summary>
     Private Shared Sub Compose(f As evtenor.Form1, ParamArray picks As Keys())
@@ -75,38 +90,5 @@ Public Class DataSetTests
             Ui.Press(f, Keys.Enter)
             Ui.Press(f, pick)
         Next
-    End Sub
-
-    <Fact>
-    Public Sub APhrasePickedAgainForARecordedCodeReplacesItsWord()
-        Ui.Run(Sub()
-                   Dim f = Ui.Main()
-                   Dim record = evtenor.Module2.DataBase_Record
-                   Ui.Press(f, Keys.Escape)
-                   f.Text1.Text = ""
-                   If evtenor.Module2.START_Code = 0 Then Ui.Raise(f.Label20, "OnClick", EventArgs.Empty)
-                   ' ㄇㄚㄇㄚ lists 媽媽 罵罵 嬤嬤 and keypad 3 records 嬤嬤; ㄇㄛㄇㄛ and keypad 1 record a
-                   ' second row; then ㄇㄚㄇㄚ puts 嬤嬤 back, and F1 with keypad 1 picks 媽媽 in its place.
-                   Dim ma = {Keys.NumPad8, Keys.NumPad7, Keys.NumPad8, Keys.NumPad7}
-                   Dim mo = {Keys.NumPad8, Keys.NumPad8, Keys.NumPad8, Keys.NumPad8}
-                   Dim codes = {ma, mo, ma}
-                   Dim picks = {Keys.NumPad3, Keys.NumPad1, Keys.NumPad1}
-                   Try
-                       For i = 0 To 2
-                           For Each key In codes(i)
-                               Ui.Press(f, key)
-                           Next
-                           If i = 2 Then Ui.Press(f, Keys.F1)
-                           Ui.Press(f.Text3, picks(i))
-                       Next
-                       Dim ds As New evtenor.選擇詞句記錄檔DataSet
-                       Call New evtenor.選擇詞句記錄檔DataSetTableAdapters.二字詞TableAdapter().Fill(ds.二字詞)
-                       Assert.Equal("媽媽", ds.二字詞.Select("Code = 'ㄇㄚㄇㄚ'").Single()("Word"))
-                   Finally
-                       Ui.Raise(f.Label20, "OnClick", EventArgs.Empty)
-                       evtenor.Module2.DataBase_Record = record
-                       f.Text1.Text = ""
-                   End Try
-               End Sub)
     End Sub
 End Class
