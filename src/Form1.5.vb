@@ -40,6 +40,15 @@ Partial Friend Class Form1
 		End If
 	End Sub
 	
+	Private Sub Text1_PreviewKeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Text1.PreviewKeyDown
+		Dim KeyCode As Short = eventArgs.KeyCode
+		' Mono takes Alt+arrow in a TextBox for a dialog key and moves the focus; as input keys the
+		' arrows reach Form1_KeyDown, where Alt+Right runs X1.
+		If KeyCode = System.Windows.Forms.Keys.Left Or KeyCode = System.Windows.Forms.Keys.Up Or KeyCode = System.Windows.Forms.Keys.Right Or KeyCode = System.Windows.Forms.Keys.Down Then
+			eventArgs.IsInputKey = True
+		End If
+	End Sub
+	
 	Private Sub Text2_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Text2.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
 		Dim Shift As Short = eventArgs.KeyData \ &H10000

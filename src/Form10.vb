@@ -1687,6 +1687,9 @@ Friend Class Form10
         Counter1 = 0
         ListCount1 = 0
         EngcmpCount = 1
+        ' Mono lays a ListBox out again on every Add, which takes minutes for thousands of rows;
+        ' between BeginUpdate and EndUpdate it does so once.
+        List1.BeginUpdate()
 Eng_Again:
         CmpEng()
         EngcmpCount = EngcmpCount + 1
@@ -1707,6 +1710,7 @@ Eng_Again:
         If EngcmpCount <> 95 Then
             GoTo Eng_Again
         End If
+        List1.EndUpdate()
         Counter1 = 0
         ListCount1 = 0
         FAST_Eng_Temp = FAST_Eng
@@ -1725,6 +1729,7 @@ Eng_Again:
         Counter1 = 0
         ListCount1 = 0
         EngcmpCount = 1
+        List1.BeginUpdate()
 Eng_Again_Second:
         CmpEng()
         EngcmpCount = EngcmpCount + 1
@@ -1741,6 +1746,7 @@ Eng_Again_Second:
         If EngcmpCount <> 95 Then
             GoTo Eng_Again_Second
         End If
+        List1.EndUpdate()
         Counter1 = 0
         ListCount1 = 0
         FAST_Eng3_Temp = FAST_Eng
@@ -1757,6 +1763,7 @@ Eng_Again_Second:
         Counter1 = 0
         ListCount1 = 0
         EngcmpCount = 1
+        List1.BeginUpdate()
 Eng_Again_Third:
         CmpEng()
         EngcmpCount = EngcmpCount + 1
@@ -1774,6 +1781,7 @@ Eng_Again_Third:
         If EngcmpCount <> 95 Then
             GoTo Eng_Again_Third
         End If
+        List1.EndUpdate()
         Counter1 = 0
         ListCount1 = 0
         FAST_Eng5_Temp = FAST_Eng

@@ -411,6 +411,9 @@ Partial Friend Class Form9
 
         Cmp_Uni_JIS_Counter = 1
 
+        ' Mono lays a ListBox out again on every Add, which takes minutes for all the kanji;
+        ' between BeginUpdate and EndUpdate it does so once.
+        List1.BeginUpdate()
 
         Do
             Call Cmp_Uni_JIS()
@@ -441,6 +444,7 @@ Partial Friend Class Form9
             ListCount2 = 0
 
         Loop Until (Cmp_Uni_JIS_Counter = 14)
+        List1.EndUpdate()
         ListCount1 = 0
         List1.Focus()
 
