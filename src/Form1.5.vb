@@ -85,6 +85,7 @@ Partial Friend Class Form1
 		' Ignore tray clicks until loading has finished.
 		If Form_Load_OK = 1 Then
 			Me.Visible = True
+			If Me.TopMost Then Me.TopMost = False : Me.TopMost = True
 			Me.BringToFront()
 			Me.Activate()
 			NotifyIcon1.Visible = False
@@ -99,6 +100,7 @@ Partial Friend Class Form1
 	Private Sub NotifyIcon2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon2.Click
 		If Form_Load_OK = 1 Then
 			Me.Visible = True
+			If Me.TopMost Then Me.TopMost = False : Me.TopMost = True
 			Me.BringToFront()
 			Me.Activate()
 			ScreenX = VB6.PixelsToTwipsX(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width) \ 2 - 2300
@@ -107,7 +109,6 @@ Partial Friend Class Form1
 	End Sub
 	
 	Private Sub CmdLabel1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdLabel1.Click
-		Me.Close()
 		Form2.Close()
 		Form2_2.Close()
 		Form3.Close()
@@ -120,6 +121,11 @@ Partial Friend Class Form1
 		Form10.Close()
 		Form11.Close()
 		Form12.Close()
+		' Mono's NotifyIcon joins no container, so Dispose of Form1 leaves the tray icons to their
+		' finalizers, which run after the window system has gone.
+		NotifyIcon1.Dispose()
+		NotifyIcon2.Dispose()
+		Me.Close()
 	End Sub
 	
 	Private Sub CmdLabel6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdLabel6.Click

@@ -120,4 +120,24 @@ Public Class Form1Tests
         GetType(NotifyIcon).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(icon, New Object() {EventArgs.Empty})
     End Sub
 
+    <Fact>
+    Public Sub ExitClosesTheSideWindowsBeforeForm1AndLetsGoOfTheTrayIcons()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   Try
+                       Ui.Press(f, Keys.End)
+                       Ui.Press(f, Keys.F11)
+                       Ui.Raise(f.CmdLabel1, "OnClick", EventArgs.Empty)
+                       ' Form2 and Form3 hand their target back to this Form1 as they close, so no new
+                       ' Form1 is made.
+                       Assert.Same(f, evtenor.My.MyProject.Forms.m_Form1)
+                       Assert.True(f.IsDisposed)
+                       ' The tray icons are let go of here, not left to their finalizers.
+                       Assert.Null(f.NotifyIcon2.Icon)
+                   Finally
+                       evtenor.Module2.Form3_Unload_cmp = 0
+                   End Try
+               End Sub)
+    End Sub
+
 End Class
