@@ -130,10 +130,6 @@ Partial Friend Class Form1
 		Form10.Close()
 		Form11.Close()
 		Form12.Close()
-		' Mono's NotifyIcon joins no container, so Dispose of Form1 leaves the tray icons to their
-		' finalizers, which run after the window system has gone.
-		NotifyIcon1.Dispose()
-		NotifyIcon2.Dispose()
 		Me.Close()
 	End Sub
 	

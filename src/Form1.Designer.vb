@@ -93,6 +93,10 @@ Partial Friend Class Form1
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.NotifyIcon2 = New System.Windows.Forms.NotifyIcon(Me.components)
+        ' Mono's NotifyIcon does not join the container it is given: joined here, the tray icons
+        ' go with Form1 and are not left to finalizers that run after the window system has gone.
+        Me.components.Add(Me.NotifyIcon1)
+        Me.components.Add(Me.NotifyIcon2)
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         CType(Me.Picture1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Picture2, System.ComponentModel.ISupportInitialize).BeginInit()
