@@ -1053,6 +1053,7 @@ Partial Class Form1
                                     My.Computer.Clipboard.SetText(Text1.Text)
                                     Text1.Text = ""
                                     Text1.Focus()
+                                    eventArgs.Handled = True
                                     Exit Sub
                                 End If
                             End If
@@ -1123,7 +1124,10 @@ Partial Class Form1
                             ' SendWait types Text1 as keystrokes and treats +, ^, %, ~,
                             ' parentheses and braces as commands. The PageUp route pastes through
                             ' the clipboard instead.
-                            System.Windows.Forms.SendKeys.SendWait(Text1.Text)
+                            Try
+                                System.Windows.Forms.SendKeys.SendWait(Text1.Text)
+                            Catch Err As Exception
+                            End Try
                             Activate()
                             TypeWord = TypeWord - 1
                             Text1.Text = ""
@@ -3041,7 +3045,10 @@ Partial Class Form1
                                     My.Computer.Clipboard.Clear()
                                     My.Computer.Clipboard.SetText(Unicode_str1)
 
-                                    System.Windows.Forms.SendKeys.SendWait(Unicode_str1)
+                                    Try
+                                        System.Windows.Forms.SendKeys.SendWait(Unicode_str1)
+                                    Catch Err As Exception
+                                    End Try
 
 
                                     Activate()
@@ -3063,7 +3070,10 @@ Partial Class Form1
                                     Sleep(20)
                                     My.Computer.Clipboard.Clear()
                                     My.Computer.Clipboard.SetText(Unicode_str1)
-                                    System.Windows.Forms.SendKeys.SendWait(Unicode_str1)
+                                    Try
+                                        System.Windows.Forms.SendKeys.SendWait(Unicode_str1)
+                                    Catch Err As Exception
+                                    End Try
                                     Activate()
 
                                     Text1.Text = ""

@@ -120,4 +120,28 @@ Public Class Form1Tests
         GetType(NotifyIcon).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(icon, New Object() {EventArgs.Empty})
     End Sub
 
+    <Fact>
+    Public Sub ESendsText1AndStaysWhenSendKeysThrows()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main()
+                   Dim wasVisible = f.Visible
+                   Dim target = f.WNo
+                   ' With Form1 itself as the target it gets the X focus, and Mono's SendKeys
+                   ' then throws on Chinese text, as with any of its windows active.
+                   f.Visible = True
+                   f.WNo = f.Handle.ToInt32()
+                   f.Text1.Text = "我你"
+                   Try
+                       Ui.Press(f, Keys.E)
+                       Assert.Equal("", f.Text1.Text)
+                   Finally
+                       f.Text1.Text = ""
+                       f.WNo = target
+                       ' Hiding Form1 hands the X focus back to the pointer root, as before.
+                       f.Hide()
+                       f.Visible = wasVisible
+                   End Try
+               End Sub)
+    End Sub
+
 End Class
