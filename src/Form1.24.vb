@@ -307,7 +307,7 @@ Partial Class Form1
             CMPTIME = "平常"
             Label10_0.Text = "  " : Label10_1.Text = "  " : Label10_2.Text = "  " : Label10_3.Text = "  "
             KeyX1 = "空" : KeyX2 = "空" : KeyX3 = "空" : KeyX4 = "空" : KEYXA = "空"
-            Keyin2th = 0
+            Keyin2th = 0 : CharRepeatCmp = 0
         End If
     End Sub
     ''' <summary>
@@ -368,7 +368,7 @@ Partial Class Form1
             CMPTIME = "平常"
             Label10_0.Text = "  " : Label10_1.Text = "  " : Label10_2.Text = "  " : Label10_3.Text = "  "
             KeyX1 = "空" : KeyX2 = "空" : KeyX3 = "空" : KeyX4 = "空" : KEYXA = "空"
-            Keyin2th = 0
+            Keyin2th = 0 : CharRepeatCmp = 0
         End If
     End Sub
     ''' <summary>
@@ -429,7 +429,7 @@ Partial Class Form1
             CMPTIME = "平常"
             Label10_0.Text = "  " : Label10_1.Text = "  " : Label10_2.Text = "  " : Label10_3.Text = "  "
             KeyX1 = "空" : KeyX2 = "空" : KeyX3 = "空" : KeyX4 = "空" : KEYXA = "空"
-            Keyin2th = 0
+            Keyin2th = 0 : CharRepeatCmp = 0
         End If
     End Sub
     ''' <summary>

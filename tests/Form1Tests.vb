@@ -30,6 +30,14 @@ Public Class Form1Tests
                    Ui.Press(f, Keys.Enter)
                    Assert.StartsWith("八捌巴", f.Label2.Text)
                    Ui.Press(f, Keys.Escape)
+                   ' ㄅㄧㄜ puts a vowel in the third slot. With no candidates listed, Ctrl+Alt+keypad 1
+                   ' in the fourth-key state starts again, and the next syllable takes its second key.
+                   f.List1.Items.Clear()
+                   For Each k In {Keys.NumPad7, Keys.NumPad1, Keys.NumPad9, Keys.NumPad1 Or Keys.Control Or Keys.Alt, Keys.NumPad7, Keys.NumPad7}
+                       Ui.Press(f, k)
+                   Next
+                   Assert.Equal("ㄚ", f.Label10_1.Text)
+                   Ui.Press(f, Keys.Escape)
                End Sub)
     End Sub
 
