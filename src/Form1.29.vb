@@ -21,7 +21,7 @@ Partial Friend Class Form1
             Xx0()
         ElseIf FAST = "乙" Then
             FASTary = New Object() {"等", "烯", "炔", "醇", "卯", "酸"}
-            Xx5()
+            Xx6()
         ElseIf FAST = "丁" Then
             FASTary = New Object() {"烷", "香", "憂"}
             Xx3()
@@ -67,18 +67,18 @@ Partial Friend Class Form1
             Xx1()
         ElseIf FAST = "十" Then
             FASTary = New Object() {"元", "點", "分", "足", "字", "全"}
-            Xx4()
+            Xx6()
         ElseIf FAST = "卜" Then
             FASTary = New Object() {"卦", "算", "居"}
-            Xx2()
+            Xx3()
         ElseIf FAST = "又" Then
             FASTary = New Object() {"是", "有", "要", "會", "再"}
-            Xx1()
+            Xx5()
         ElseIf FAST = "三" Then
             ' 三 starts the three-stroke keys, which run to 才. Keys before it have one or two
             ' strokes.
             FASTary = New Object() {"八", "點", "重", "峽", "星", "國", "軍", "角"}
-            Xx7()
+            Xx8()
         ElseIf FAST = "下" Then
             FASTary = New Object() {"午", "跌", "降", "來", "游", "去", "令", "車", "列"}
             Xx9()
@@ -87,7 +87,7 @@ Partial Friend Class Form1
             Xx4()
         ElseIf FAST = "上" Then
             FASTary = New Object() {"午", "面", "司", "市", "去", "述", "漲", "級", "揚", "班", "海", "升", "帝", "天", "下"}
-            Xx13()
+            Xx15()
         ElseIf FAST = "凡" Then
             FASTary = New Object() {"是", "事", "人", "夫", "心"}
             Xx5()
@@ -96,7 +96,7 @@ Partial Friend Class Form1
             Xx7()
         ElseIf FAST = "也" Then
             FASTary = New Object() {"許", "好", "是", "要", "想", "會", "不", "就", "罷"}
-            Xx5()
+            Xx9()
         ElseIf FAST = "乞" Then
             FASTary = New Object() {"丐", "討", "食", "求", "兒", "憐"}
             Xx6()
@@ -108,16 +108,16 @@ Partial Friend Class Form1
             Xx13()
         ElseIf FAST = "叉" Then
             FASTary = New Object() {"路", "子", "腰", "燒"}
-            Xx2()
+            Xx4()
         ElseIf FAST = "口" Then
             FASTary = New Object() {"號", "角", "頭", "味", "氣", "袋", "吻", "腔", "德"}
             Xx9()
         ElseIf FAST = "土" Then
             FASTary = New Object() {"地", "司", "城", "壤", "木", "庫", "雞", "產"}
-            Xx7()
+            Xx8()
         ElseIf FAST = "士" Then
             FASTary = New Object() {"林", "氣", "兵", "官", "族", "紳"}
-            Xx5()
+            Xx6()
         ElseIf FAST = "夕" Then
             FASTary = New Object() {"陽", "照"}
             Xx2()
@@ -131,7 +131,7 @@ Partial Friend Class Form1
             Xx10()
         ElseIf FAST = "子" Then
             FASTary = New Object() {"彈", "女", "弟", "孫", "民", "宮", "嗣", "孝"}
-            Xx7()
+            Xx8()
         ElseIf FAST = "寸" Then
             FASTary = New Object() {"步", "斷"}
             Xx2()
@@ -140,21 +140,19 @@ Partial Friend Class Form1
             Xx10()
         ElseIf FAST = "山" Then
             FASTary = New Object() {"區", "路", "地", "胞", "坡", "莊", "河", "林", "水", "上", "下", "中", "人", "豬", "神"}
-            ' 山 has 15 entries and calls Xx15, a case where the routine digit and the entry count
-            ' agree.
             Xx15()
         ElseIf FAST = "川" Then
             FASTary = New Object() {"流", "菜", "芎"}
             Xx3()
         ElseIf FAST = "工" Then
             FASTary = New Object() {"作", "程", "地", "業", "廠", "會", "具", "商", "人"}
-            Xx8()
+            Xx9()
         ElseIf FAST = "己" Then
             FASTary = New Object() {"見", "身"}
             Xx2()
         ElseIf FAST = "已" Then
             FASTary = New Object() {"經", "婚", "往", "是", "有"}
-            Xx3()
+            Xx5()
         ElseIf FAST = "巾" Then
             FASTary = New Object() {"幗"}
             Xx1()
@@ -199,7 +197,7 @@ Partial Friend Class Form1
             Xx8()
         ElseIf FAST = "五" Then
             FASTary = New Object() {"點", "輕", "股", "金", "權", "福", "專", "峰", "堵", "花"}
-            Xx9()
+            Xx10()
         ElseIf FAST = "亢" Then
             FASTary = New Object() {"奮", "旱"}
             Xx2()
@@ -214,7 +212,7 @@ Partial Friend Class Form1
             Xx7()
         ElseIf FAST = "仍" Then
             FASTary = New Object() {"然", "舊", "會"}
-            Xx2()
+            Xx3()
         ElseIf FAST = "今" Then
             FASTary = New Object() {"年", "天", "日", "後", "晚", "夜", "晨", "朝"}
             Xx8()
@@ -277,7 +275,7 @@ Partial Friend Class Form1
             Xx7()
         ElseIf FAST = "反" Then
             FASTary = New Object() {"對", "省", "覆", "光", "射", "彈", "映", "應", "而", "駁", "轉", "倒"}
-            Xx8()
+            Xx12()
         ElseIf FAST = "天" Then
             FASTary = New Object() {"下", "氣", "宮", "然", "才", "堂", "生", "王", "使", "父", "文", "體", "象", "晴"}
             Xx14()
