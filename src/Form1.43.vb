@@ -411,7 +411,7 @@ Partial Class Form1
             Exit Sub
         End If
         If FAST = "罪" Then
-            Me.FASTary = New Object() {"嫌", "名", "犯", "行", "狀", "證", "人", "惡", "魁", "惡", "過", "案", "孽", "愆"}
+            Me.FASTary = New Object() {"嫌", "名", "犯", "行", "狀", "證", "人", "惡", "魁", "過", "案", "孽", "愆"}
             Xx0()
             Exit Sub
         End If
