@@ -628,7 +628,7 @@ Partial Friend Class Form1
         End If
 
         If FAST = "截" Then
-            FASTary = {"止", "然", "斷", "獲", "稿", "然", "長", "住", "開", "去"}
+            FASTary = {"止", "然", "斷", "獲", "稿", "長", "住", "開", "去"}
             Xx0()
             Exit Sub
         End If
