@@ -212,6 +212,7 @@ Partial Friend Class Form1
                         '-----------------------------------------------------搜尋二字詞
                         If KL_INI_LineStr1 = "搜尋二字詞 = 開啟" Then
                             STOP_List_ch2 = 0
+                            Me.Label19.BackColor = Me.Label12.BackColor
                         End If
 
                         If KL_INI_LineStr1 = "搜尋二字詞 = 關閉" Then
@@ -303,6 +304,7 @@ Partial Friend Class Form1
 
             If TypeWord = 0 Then
                 TypeWord = 1
+                Me.Label9.Text = CStr(TypeWord) & "字"
             Else
                 TypeWord = TypeWord - 1
                 Me.Label9.Text = CStr(TypeWord) & "字"
