@@ -24,6 +24,10 @@ Partial Friend Class Form6
 			LoadLine1 = List2.Items.Count 'kkk
 			' Val returns 0 for text that does not start with a number, so such input is cleared
 			' by the next branch like any other out-of-range number.
+			If Val(Text1.Text) > Integer.MaxValue Or Val(Text1.Text) < Integer.MinValue Then
+				Text1.Text = ""
+				Exit Sub
+			End If
 			CmpNumber1 = Val(Text1.Text)
 			If CmpNumber1 <= 0 Then
 				Text1.Text = ""

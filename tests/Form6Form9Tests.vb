@@ -51,10 +51,13 @@ Public Class Form6Form9Tests
                    f.Text1.Text = "甲"
                    Dim f6 = OpenForm6(f)
                    f6.List1.SelectedIndex = f6.List1.Items.IndexOf("23劃")
-                   ' A number past the end of the list is cleared and picks nothing.
-                   f6.Text1.Text = "156"
-                   Ui.Press(f6.Text1, Keys.Enter)
-                   Assert.Equal("", f6.Text1.Text)
+                   ' A number past the end of the list, or past the Integer range, is cleared and
+                   ' picks nothing.
+                   For Each number In {"156", "99999999999"}
+                       f6.Text1.Text = number
+                       Ui.Press(f6.Text1, Keys.Enter)
+                       Assert.Equal("", f6.Text1.Text)
+                   Next
                    Assert.True(f6.Visible)
                    f6.Text1.Text = "2"
                    Ui.Press(f6.Text1, Keys.Enter)
