@@ -491,8 +491,8 @@ Friend Class Form7
             End If
         End If
 		' The numpad * key scans from the first item for the first entry exactly 3 characters long
-		' and selects it. DontOutPut is set first, so the selection change only scrolls and does
-		' not insert the word. The counters are reset afterwards, so every press finds the same
+		' and selects it. DontOutPut is set first when the selection will change, so that change
+		' only scrolls and does not insert the word. The counters are reset afterwards, so every press finds the same
 		' first match.
 		If KeyCode = 106 Then '快速鍵*鍵 跳轉至3個字詞
             If List2.Items.Count = 0 Then Exit Sub
@@ -500,7 +500,7 @@ Friend Class Form7
                 If _
                 Len(GetItemString(List2, FindList2_3ch_Quick1)) = 3 _
                 Then
-                    DontOutPut = 1
+                    If List2.SelectedIndex <> FindList2_3ch_Quick1 Then DontOutPut = 1
                     List2.SelectedIndex = FindList2_3ch_Quick1
                     FindList2_3ch_Quick2 = 1
                 Else
@@ -521,7 +521,7 @@ Friend Class Form7
                 If _
                 Len(GetItemString(List2, FindList2_4ch_Quick1)) = 4 _
                 Then
-                    DontOutPut = 1
+                    If List2.SelectedIndex <> FindList2_4ch_Quick1 Then DontOutPut = 1
                     List2.SelectedIndex = FindList2_4ch_Quick1
                     FindList2_4ch_Quick2 = 1
                 Else
