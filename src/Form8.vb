@@ -259,7 +259,7 @@ Partial Friend Class Form8
                     AutoEnter()
                     FAST2010_3_and_CODE = 0
                     Exit Sub
-                ElseIf FAST2010_3_and_CODE = 0 Then 
+                ElseIf FAST2010_3_and_CODE = 0 And List1.Items.Count > 7 Then
                     AutoEnter_Number = 8
                     AutoEnter_Normal()
                     Exit Sub
@@ -279,7 +279,7 @@ Partial Friend Class Form8
                     AutoEnter()
                     FAST2010_3_and_CODE = 0
                     Exit Sub
-                ElseIf FAST2010_3_and_CODE = 0 Then 
+                ElseIf FAST2010_3_and_CODE = 0 And List1.Items.Count > 8 Then
                     AutoEnter_Number = 9
                     AutoEnter_Normal()
                     Exit Sub

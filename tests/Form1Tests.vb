@@ -95,6 +95,11 @@ Public Class Form1Tests
                    ' No window manager runs under xvfb to activate the new window.
                    Ui.Raise(w, "OnActivated", EventArgs.Empty)
                    Dim words = w.List1.Items.Cast(Of Object)().Select(Function(x) x.ToString()).ToList()
+                   ' Keypad 8 picks nothing from a list of fewer than eight words.
+                   w.List1.Items.Clear()
+                   w.List1.Items.AddRange({"木瓜", "木材"})
+                   Ui.Press(w.Text1, Keys.NumPad8)
+                   Assert.Equal("木", f.Text1.Text)
                    w.Hide()
                    f.Text1.Text = ""
                    Assert.Contains(words, Function(x) x.Contains("木瓜"))
