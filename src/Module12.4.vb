@@ -270,7 +270,7 @@ Partial Module Module12
 
             End If
 
-            If FASTch4code = FASTch4code_Temp2 Then
+            If Len(TOP_ChX3(TOP_Counter1)) >= 3 AndAlso FASTch4code = FASTch4code_Temp2 Then
                 Form1.List1.Items.Add(TOP_ChX(TOP_Counter1))
                 TOP_ListCount1 = TOP_ListCount1 + 1
             End If
