@@ -296,6 +296,7 @@ Module Module2
             Form1.Label9.BackColor = System.Drawing.Color.Black
             Form1.Label9.ForeColor = System.Drawing.Color.Yellow
             Form1.Label11.BackColor = System.Drawing.Color.Black
+            Form1.Label11.ForeColor = System.Drawing.Color.Yellow
             Form1.Label4.BackColor = System.Drawing.Color.Black
             Form1.Label4.ForeColor = System.Drawing.Color.Yellow
             Form1.List1.BackColor = System.Drawing.Color.Black
