@@ -283,8 +283,8 @@ Partial Friend Class Form1
             FASTary = New Object() {"婦", "人", "妻", "婿", "家", "子", "君"}
             Xx7()
         ElseIf FAST = "太" Then
-            FASTary = New Object() {"太", "平", "陽", "空", "少", "子", "保", "極", "早", "晚", "空", "虛", "古", "后"}
-            Xx14()
+            FASTary = New Object() {"太", "平", "陽", "空", "少", "子", "保", "極", "早", "晚", "虛", "古", "后"}
+            Xx13()
         ElseIf FAST = "夭" Then
             FASTary = New Object() {"折", "壽"}
             Xx2()
@@ -404,7 +404,7 @@ Partial Friend Class Form1
             FASTary = New Object() {"等", "烷"}
             Xx2()
         ElseIf FAST = "世" Then
-            FASTary = New Object() {"界", "紀", "人", "貿", "界", "家", "上", "代", "間", "宗", "外", "俗", "居", "局", "事", "盟", "風", "故"}
+            FASTary = New Object() {"界", "紀", "人", "貿", "家", "上", "代", "間", "宗", "外", "俗", "居", "局", "事", "盟", "風", "故"}
             Xx0()
         ElseIf FAST = "丕" Then
             FASTary = New Object() {"變"}
@@ -497,7 +497,7 @@ Partial Friend Class Form1
             FASTary = New Object() {"京", "市", "縣", "港", "韓", "部", "上", "區", "斗", "門", "投", "美", "宜", "方", "約", "平", "大", "歐"}
             Xx0()
         ElseIf FAST = "半" Then
-            FASTary = New Object() {"數", "天", "島", "夜", "途", "路", "生", "票", "徑", "價", "身", "途", "百", "死", "山", "空", "圓", "夜"}
+            FASTary = New Object() {"數", "天", "島", "夜", "途", "路", "生", "票", "徑", "價", "身", "百", "死", "山", "空", "圓"}
             Xx0()
         ElseIf FAST = "卡" Then
             FASTary = New Object() {"車", "通", "片", "帶", "住", "門", "式"}

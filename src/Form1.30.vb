@@ -45,7 +45,7 @@ Partial Class Form1
             FASTary = New Object() {"包", "革", "膚", "球", "夾", "帶", "鞋", "箱", "件", "肉", "衣", "毛", "質", "蛋", "膜", "癢", "疹", "脂"}
             Xx0()
         ElseIf (FAST = "目") Then
-            FASTary = New Object() {"前", "標", "的", "睹", "擊", "光", "錄", "瞪", "眩", "送", "力", "眩", "眶"}
+            FASTary = New Object() {"前", "標", "的", "睹", "擊", "光", "錄", "瞪", "眩", "送", "力", "眶"}
             Xx0()
         ElseIf (FAST = "矛") Then
             FASTary = New Object() {"盾", "頭"}
@@ -67,7 +67,7 @@ Partial Class Form1
             FASTary = New Object() {"道", "位", "居"}
             Xx0()
         ElseIf (FAST = "立") Then
-            FASTary = New Object() {"委", "即", "場", "法", "刻", "院", "人", "體", "方", "下", "意", "案", "國", "足", "德", "志", "竿", "足"}
+            FASTary = New Object() {"委", "即", "場", "法", "刻", "院", "人", "體", "方", "下", "意", "案", "國", "足", "德", "志", "竿"}
             Xx0()
         ElseIf (FAST = "丟") Then
             FASTary = New Object() {"棄", "掉", "下", "臉", "人", "開", "失"}
@@ -184,7 +184,7 @@ Partial Class Form1
             FASTary = New Object() {"象", "尼", "刷", "度", "證", "章", "表", "信", "鑑", "花", "本", "染", "行", "出", "發", "成", "記", "堂"}
             Xx0()
         ElseIf (FAST = "危") Then
-            FASTary = New Object() {"機", "險", "害", "及", "急", "樓", "言", "難", "城", "局", "亡", "言", "境", "殆"}
+            FASTary = New Object() {"機", "險", "害", "及", "急", "樓", "言", "難", "城", "局", "亡", "境", "殆"}
             Xx0()
         ElseIf (FAST = "吉") Then
             FASTary = New Object() {"祥", "利", "他", "林", "普", "凶", "日", "羊", "慶", "貝", "人", "兆", "房"}
@@ -282,7 +282,7 @@ Partial Class Form1
             FASTary = New Object() {"們"}
             Xx0()
         ElseIf (FAST = "如") Then
-            FASTary = New Object() {"果", "何", "此", "今", "下", "期", "同", "一", "願", "意", "是", "願", "常", "上", "昔", "廁", "約", "雲"}
+            FASTary = New Object() {"果", "何", "此", "今", "下", "期", "同", "一", "願", "意", "是", "常", "上", "昔", "廁", "約", "雲"}
             Xx0()
         ElseIf (FAST = "字") Then
             FASTary = New Object() {"樣", "眼", "畫", "體", "號", "型", "典", "形", "幕", "母", "條", "句", "跡", "數", "音", "面", "書", "彙"}
@@ -474,7 +474,7 @@ Partial Class Form1
         ElseIf (FAST = "耳") Then
             ' Entries are strings, not always single characters: "目一新" holds three. Code that
             ' reads FASTary cannot assume one character per entry.
-            FASTary = New Object() {"朵", "聞", "目", "目一新", "熟", "光", "環", "語", "聾", "際", "機", "鳴", "熟", "門", "根", "力", "順"}
+            FASTary = New Object() {"朵", "聞", "目", "目一新", "熟", "光", "環", "語", "聾", "際", "機", "鳴", "門", "根", "力", "順"}
             Xx0()
             Exit Sub
         ElseIf (FAST = "肉") Then
