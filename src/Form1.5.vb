@@ -61,8 +61,9 @@ Partial Friend Class Form1
 				Exit Sub
 			End If
 			
-			' Val returns 0 for non-numeric text, so such input is rejected below like zero or
-			' negatives.
+			' Val returns 0 for non-numeric text, and a number past the Integer range is emptied
+			' first, so such input is rejected below like zero or negatives.
+			If Math.Abs(Val(Text2.Text)) > Integer.MaxValue Then Text2.Text = ""
 			InputFileTextList = Val(Text2.Text)
 			If InputFileTextList <= 0 Then
 				Text2.Text = ""
