@@ -30,6 +30,14 @@ Public Class Form1Tests
                    Ui.Press(f, Keys.Enter)
                    Assert.StartsWith("八捌巴", f.Label2.Text)
                    Ui.Press(f, Keys.Escape)
+                   ' ㄅㄧㄜ puts a vowel in the third slot. With no candidates listed, Ctrl+Alt+keypad 1
+                   ' in the fourth-key state starts again, and the next syllable takes its second key.
+                   f.List1.Items.Clear()
+                   For Each k In {Keys.NumPad7, Keys.NumPad1, Keys.NumPad9, Keys.NumPad1 Or Keys.Control Or Keys.Alt, Keys.NumPad7, Keys.NumPad7}
+                       Ui.Press(f, k)
+                   Next
+                   Assert.Equal("ㄚ", f.Label10_1.Text)
+                   Ui.Press(f, Keys.Escape)
                End Sub)
     End Sub
 
@@ -87,6 +95,11 @@ Public Class Form1Tests
                    ' No window manager runs under xvfb to activate the new window.
                    Ui.Raise(w, "OnActivated", EventArgs.Empty)
                    Dim words = w.List1.Items.Cast(Of Object)().Select(Function(x) x.ToString()).ToList()
+                   ' Keypad 8 picks nothing from a list of fewer than eight words.
+                   w.List1.Items.Clear()
+                   w.List1.Items.AddRange({"木瓜", "木材"})
+                   Ui.Press(w.Text1, Keys.NumPad8)
+                   Assert.Equal("木", f.Text1.Text)
                    w.Hide()
                    f.Text1.Text = ""
                    Assert.Contains(words, Function(x) x.Contains("木瓜"))
