@@ -62,8 +62,7 @@ Friend Module Ui
 
     ''' <summary>Raises a key down and key up on a form, as the window system does for a typed key.</summary>
     Public Sub Press(form As Control, key As Keys)
-        Dim args As New KeyEventArgs(key)
-        Raise(form, "OnKeyDown", args)
+        Raise(form, "OnKeyDown", New KeyEventArgs(key))
         Raise(form, "OnKeyUp", New KeyEventArgs(key))
         Application.DoEvents()
     End Sub
