@@ -19,7 +19,7 @@ Public Class Form6Form9Tests
         Return f9
     End Function
 
-    Private Shared Function Items(list As ListBox) As String
+    Private Shared Function JoinedItems(list As ListBox) As String
         Return String.Concat(list.Items.Cast(Of Object)())
     End Function
 
@@ -32,14 +32,14 @@ Public Class Form6Form9Tests
                    f6.List1.SelectedIndex = f6.List1.Items.IndexOf("22劃")
                    ' The tables below 23 strokes hold one empty entry, for want of their characters.
                    Assert.Equal(1, f6.List2.Items.Count)
-                   Assert.Equal("", Items(f6.List2))
+                   Assert.Equal("", JoinedItems(f6.List2))
                    ' Down in the number box steps to the next stroke count.
                    Ui.Press(f6.Text1, Keys.Down)
                    Assert.Equal("23劃", f6.List1.Text)
                    Assert.Equal(155, f6.List2.Items.Count)
                    Assert.Equal("囌", f6.List2.Items(0))
                    f6.List1.SelectedIndex = f6.List1.Items.IndexOf("48劃")
-                   Assert.Equal("龘", Items(f6.List2))
+                   Assert.Equal("龘", JoinedItems(f6.List2))
                    Ui.Press(f6, Keys.Escape)
                End Sub)
     End Sub
@@ -137,12 +137,12 @@ Public Class Form6Form9Tests
         Ui.Run(Sub()
                    Dim f = Ui.Main()
                    Dim f9 = OpenForm9(f, " 1 劃")
-                   Assert.Equal("一乙丶丿亅", Items(f9.List1))
+                   Assert.Equal("一乙丶丿亅", JoinedItems(f9.List1))
                    f9 = OpenForm9(f, " 25劃")
-                   Assert.Equal("廳攬纛臠蠻覊躡釁鑰鑵靉顱鬣鹽黌鼈", Items(f9.List1))
+                   Assert.Equal("廳攬纛臠蠻覊躡釁鑰鑵靉顱鬣鹽黌鼈", JoinedItems(f9.List1))
                    f9 = OpenForm9(f, "日文符號")
                    Assert.Equal(270, f9.List1.Items.Count)
-                   Assert.StartsWith("゛゜ヽヾゝゞ〃仝々〆〇", Items(f9.List1))
+                   Assert.StartsWith("゛゜ヽヾゝゞ〃仝々〆〇", JoinedItems(f9.List1))
                    Ui.Press(f9, Keys.Escape)
                End Sub)
     End Sub
