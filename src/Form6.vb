@@ -23,11 +23,9 @@ Partial Friend Class Form6
 			If Text1.Text = "" Then Exit Sub
 			LoadLine1 = List2.Items.Count 'kkk
 			' Val returns 0 for text that does not start with a number, so such input is cleared
-			' by the next branch like any other out-of-range number.
-			If Val(Text1.Text) > Integer.MaxValue Or Val(Text1.Text) < Integer.MinValue Then
-				Text1.Text = ""
-				Exit Sub
-			End If
+			' by the next branch like any other out-of-range number, as is a number past the
+			' Integer range, emptied first.
+			If Math.Abs(Val(Text1.Text)) > Integer.MaxValue Then Text1.Text = ""
 			CmpNumber1 = Val(Text1.Text)
 			If CmpNumber1 <= 0 Then
 				Text1.Text = ""
