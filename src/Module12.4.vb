@@ -268,11 +268,11 @@ Partial Module Module12
                     FASTch4code_Temp2 = Mid(TOP_ChX3(TOP_Counter1), 1, 3)
                 End If
 
-            End If
+                If FASTch4code = FASTch4code_Temp2 Then
+                    Form1.List1.Items.Add(TOP_ChX(TOP_Counter1))
+                    TOP_ListCount1 = TOP_ListCount1 + 1
+                End If
 
-            If Len(TOP_ChX3(TOP_Counter1)) >= 3 AndAlso FASTch4code = FASTch4code_Temp2 Then
-                Form1.List1.Items.Add(TOP_ChX(TOP_Counter1))
-                TOP_ListCount1 = TOP_ListCount1 + 1
             End If
 
         Next
