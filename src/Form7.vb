@@ -492,8 +492,8 @@ Friend Class Form7
         End If
 		' The numpad * key scans from the first item for the first entry exactly 3 characters long
 		' and selects it. DontOutPut is set first when the selection will change, so that change
-		' only scrolls and does not insert the word. The counters are reset afterwards, so every press finds the same
-		' first match.
+		' only scrolls and does not insert the word. The counters are reset afterwards, so every
+		' press finds the same first match.
 		If KeyCode = 106 Then '快速鍵*鍵 跳轉至3個字詞
             If List2.Items.Count = 0 Then Exit Sub
             Do
