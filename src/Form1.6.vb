@@ -1121,11 +1121,12 @@ Partial Class Form1
                             ' here.
                             SetForegroundWindow(WNo)
                             Sleep(20)
-                            ' SendWait types Text1 as keystrokes and treats +, ^, %, ~,
-                            ' parentheses and braces as commands. The PageUp route pastes through
-                            ' the clipboard instead.
+                            ' SendWait types Text1 as keystrokes; +, ^, % and ~ go in braces so
+                            ' they are not read as Shift, Ctrl, Alt and Enter. Parentheses and
+                            ' braces are still commands. The PageUp route pastes through the
+                            ' clipboard instead.
                             Try
-                                System.Windows.Forms.SendKeys.SendWait(Text1.Text)
+                                System.Windows.Forms.SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(Text1.Text, "[+^%~]", "{$0}"))
                             Catch Err As Exception
                             End Try
                             Activate()
@@ -3046,7 +3047,7 @@ Partial Class Form1
                                     My.Computer.Clipboard.SetText(Unicode_str1)
 
                                     Try
-                                        System.Windows.Forms.SendKeys.SendWait(Unicode_str1)
+                                        System.Windows.Forms.SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(Unicode_str1, "[+^%~]", "{$0}"))
                                     Catch Err As Exception
                                     End Try
 
@@ -3071,7 +3072,7 @@ Partial Class Form1
                                     My.Computer.Clipboard.Clear()
                                     My.Computer.Clipboard.SetText(Unicode_str1)
                                     Try
-                                        System.Windows.Forms.SendKeys.SendWait(Unicode_str1)
+                                        System.Windows.Forms.SendKeys.SendWait(System.Text.RegularExpressions.Regex.Replace(Unicode_str1, "[+^%~]", "{$0}"))
                                     Catch Err As Exception
                                     End Try
                                     Activate()

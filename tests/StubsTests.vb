@@ -156,6 +156,16 @@ Public Class StubsTests
                    Finally
                        Forms.Form5.Close()
                    End Try
+                   ' +, ^ and ~ in Text1 are no Shift, Ctrl or Enter: the letters arrive as typed.
+                   ' Mono's SendKeys types no key for those symbols themselves.
+                   Using other As New Form(), box As New TextBox()
+                       other.Controls.Add(box)
+                       other.Show()
+                       f.WNo = other.Handle.ToInt32
+                       f.Text1.Text = "a+b^c~d"
+                       Ui.Press(f, Keys.E)
+                       Assert.Equal("abcd", New String(box.Text.Where(AddressOf Char.IsLetter).ToArray()))
+                   End Using
                End Sub)
     End Sub
 End Class
