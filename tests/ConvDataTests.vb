@@ -16,14 +16,7 @@ Public Class ConvDataTests
                    Dim log = evtenor.My.MyProject.Forms.Form3.List2
                    Assert.Equal("万国码与繁体中文", log.Items(log.Items.Count - 1))
                    ' A + in the text is no Shift: the letters arrive as typed.
-                   Using other As New Form(), box As New TextBox()
-                       other.Controls.Add(box)
-                       other.Show()
-                       f.WNo = other.Handle.ToInt32
-                       f.Text1.Text = "a+b"
-                       Ui.Press(f, Keys.P)
-                       Assert.Equal("ab", New String(box.Text.Where(AddressOf Char.IsLetter).ToArray()))
-                   End Using
+                   Assert.Equal("ab", Ui.LettersSent(f, "a+b", Keys.P))
                End Sub)
     End Sub
 

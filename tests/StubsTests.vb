@@ -157,15 +157,7 @@ Public Class StubsTests
                        Forms.Form5.Close()
                    End Try
                    ' +, ^ and ~ in Text1 are no Shift, Ctrl or Enter: the letters arrive as typed.
-                   ' Mono's SendKeys types no key for those symbols themselves.
-                   Using other As New Form(), box As New TextBox()
-                       other.Controls.Add(box)
-                       other.Show()
-                       f.WNo = other.Handle.ToInt32
-                       f.Text1.Text = "a+b^c~d"
-                       Ui.Press(f, Keys.E)
-                       Assert.Equal("abcd", New String(box.Text.Where(AddressOf Char.IsLetter).ToArray()))
-                   End Using
+                   Assert.Equal("abcd", Ui.LettersSent(f, "a+b^c~d", Keys.E))
                End Sub)
     End Sub
 End Class

@@ -67,6 +67,21 @@ Friend Module Ui
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Puts text in Form1's Text1, aims it at a new window's text box and presses key there; returns
+    ''' the letters that box receives. Mono's SendKeys types no key for +, ^ or ~ themselves.
+    ''' </summary>
+    Public Function LettersSent(f As evtenor.Form1, text As String, key As Keys) As String
+        Using other As New Form(), box As New TextBox()
+            other.Controls.Add(box)
+            other.Show()
+            f.WNo = other.Handle.ToInt32
+            f.Text1.Text = text
+            Press(f, key)
+            Return New String(box.Text.Where(AddressOf Char.IsLetter).ToArray())
+        End Using
+    End Function
+
     ''' <summary>Calls a protected On... raiser of a control, so its handlers run as for a real event.</summary>
     Public Sub Raise(target As Control, raiser As String, args As EventArgs)
         Dim m = GetType(Control).GetMethod(raiser, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Type() {args.GetType()}, Nothing)
